@@ -9,7 +9,9 @@ Module Program
             Dim image As Drawing.Bitmap = entry.Value
             Console.WriteLine("{0}: {1}x{2}", entry.Key, image.Width, image.Height)
         Next
-        Console.WriteLine("bg1 property: {0}x{1}", My.Resources.bg1.Width, My.Resources.bg1.Height)
-        Console.WriteLine("Dashboard_Alt_512x512 property: {0}x{1}", My.Resources.Dashboard_Alt_512x512.Width, My.Resources.Dashboard_Alt_512x512.Height)
+        Dim bg1 = My.Resources.bg1
+        Console.WriteLine("bg1 property: {0}x{1}", bg1.Width, bg1.Height)
+        Dim dashboard = My.Resources.Dashboard_Alt_512x512
+        Console.WriteLine("Dashboard_Alt_512x512 property: {0}x{1}", dashboard.Width, dashboard.Height)
     End Sub
 End Module
